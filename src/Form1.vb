@@ -65,6 +65,7 @@ Public Class Form1
             g.DrawLine(Pens.Blue, XOld, CInt(160 - Y2Old), X, CInt(160 - Y2))
             g.DrawLine(Pens.Blue, XOld, CInt(350 - Y3Old), X, CInt(350 - Y3))
         Next i
+        g.Dispose()
 
     End Sub
 
